@@ -1,0 +1,26 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Data.OleDb
+
+
+Public Class atualizarProdutos
+
+   Public Sub New()
+      MyBase.New()
+
+      'This call is required by the Windows Form Designer.
+      InitializeComponent()
+
+      'Add any initialization after the InitializeComponent() call
+   End Sub
+
+   Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+
+      Dim prodAtualizar As New AcessoBD()
+
+      ' CInt throws when the code box is empty or not a number, so the update is never reached.
+      prodAtualizar.atualizarProdutos(CInt(txtProductID.Text), txtProductName.Text)
+   End Sub
+
+End Class
