@@ -16,25 +16,40 @@ Partial Public Class frmPrincipal
 
     End Sub
 
-    Private Sub btnProductsList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsList.Click
-
+    Private Sub btnProductsAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsAddItem.Click, MenuItem3.Click
+        Dim incluir As New incluirProdutos
+        incluir.MdiParent = Me
+        incluir.Show()
     End Sub
 
-    Private Sub btnProductsAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsAddItem.Click
+    Private Sub btnProductsUpdateItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsUpdateItem.Click, MenuItem4.Click
+        ' This part has no update form. The ID text is converted to Integer implicitly, so an empty
+        ' or non-numeric ID throws before the name is asked for.
+        Dim ProductID As Integer = InputBox("Product ID:", "Update Item")
+        Dim ProductName As String = InputBox("New product name:", "Update Item")
+        Dim Produto As New AcessoBD
+        Produto.ProductsUpdateItem(ProductID, ProductName)
     End Sub
 
-    Private Sub btnProductsUpdateItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsUpdateItem.Click
+    Private Sub btnProductsDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsDeleteItem.Click, MenuItem5.Click
+        Dim Produto As New AcessoBD
+        Produto.ProductsDeleteItem(InputBox("Product ID:", "Delete Item"))
     End Sub
 
-    Private Sub btnProductsDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsDeleteItem.Click
-
-    End Sub
-
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click, btnProductsList.Click
         ' Each click opens another list window. Setting MdiParent before Show keeps it inside this
         ' window, which is an MDI container.
         Dim produtos As New listaProdutos
         produtos.MdiParent = Me
         produtos.Show()
+    End Sub
+
+    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
+        ' Closing the main window ends Application.Run, and with it the program.
+        Me.Close()
+    End Sub
+
+    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+        MessageBox.Show(Application.ProductName & " " & Application.ProductVersion, "Sobre")
     End Sub
 End Class

@@ -62,4 +62,13 @@ Public Class frmPrincipal
       excluir.Show()
    End Sub 'MenuItem5_Click
 
+   Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
+      ' Closing the main window ends Application.Run, and with it the program.
+      Me.Close()
+   End Sub 'MenuItem7_Click
+
+   Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
+      MessageBox.Show(Application.ProductName & " " & Application.ProductVersion, "Sobre")
+   End Sub 'MenuItem12_Click
+
 End Class
