@@ -3,7 +3,6 @@
 ' hands the SQL work to SQLite through Mono.Data.Sqlite. The database is the file that Data Source
 ' names, looked for in the working directory (Northwind.mdb, made from Northwind.sql); "EXECUTE name"
 ' runs the saved query of that name from the database's SavedQueries table.
-Imports System.Collections.Generic
 Imports System.Data.Common
 Imports System.IO
 Imports Mono.Data.Sqlite
