@@ -70,8 +70,11 @@ Public Class AcessoBD
         oCmd.CommandText = "EXECUTE procProductsAddItem"
         ' The connection must be open before ExecuteNonQuery runs.
         oConn.Open()
-        oCmd.ExecuteNonQuery()
-        oConn.Close()
+        Try
+            oCmd.ExecuteNonQuery()
+        Finally
+            oConn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Parameters bind by position here too, so ProductID goes first, then the name.
@@ -102,8 +105,11 @@ Public Class AcessoBD
 
         oCmd.CommandText = "EXECUTE procProductsUpdateItem"
         oConn.Open()
-        oCmd.ExecuteNonQuery()
-        oConn.Close()
+        Try
+            oCmd.ExecuteNonQuery()
+        Finally
+            oConn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' The affected-row count returned by ExecuteNonQuery is not used.
@@ -124,7 +130,10 @@ Public Class AcessoBD
 
         oCmd.CommandText = "EXECUTE procProductsDeleteItem"
         oConn.Open()
-        oCmd.ExecuteNonQuery()
-        oConn.Close()
+        Try
+            oCmd.ExecuteNonQuery()
+        Finally
+            oConn.Close()
+        End Try
     End Sub
 End Class

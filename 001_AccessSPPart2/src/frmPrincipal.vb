@@ -24,8 +24,12 @@ Partial Public Class frmPrincipal
 
     Private Sub btnProductsUpdateItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsUpdateItem.Click, MenuItem4.Click
         ' This part has no update form. The ID text is converted to Integer implicitly, so an empty
-        ' or non-numeric ID throws before the name is asked for.
-        Dim ProductID As Integer = InputBox("Product ID:", "Update Item")
+        ' or non-numeric ID is refused before the name is asked for.
+        Dim ProductID As String = InputBox("Product ID:", "Update Item")
+        If Not IsNumeric(ProductID) Then
+            MessageBox.Show("Product ID must be a number.", "Update Item")
+            Return
+        End If
         Dim ProductName As String = InputBox("New product name:", "Update Item")
         Dim Produto As New AcessoBD
         Produto.ProductsUpdateItem(ProductID, ProductName)
@@ -33,7 +37,12 @@ Partial Public Class frmPrincipal
 
     Private Sub btnProductsDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductsDeleteItem.Click, MenuItem5.Click
         Dim Produto As New AcessoBD
-        Produto.ProductsDeleteItem(InputBox("Product ID:", "Delete Item"))
+        Dim ProductID As String = InputBox("Product ID:", "Delete Item")
+        If Not IsNumeric(ProductID) Then
+            MessageBox.Show("Product ID must be a number.", "Delete Item")
+            Return
+        End If
+        Produto.ProductsDeleteItem(ProductID)
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click, btnProductsList.Click

@@ -12,8 +12,11 @@ Partial Public Class incluirProdutos
 
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
         Dim Produto As New AcessoBD
-        ' Supplier and category text are converted to Integer implicitly, so empty or non-numeric
-        ' text throws before the database is reached.
+        ' Supplier and category text are converted to Integer implicitly, so both must be numbers.
+        If Not (IsNumeric(txtSupplierID.Text) AndAlso IsNumeric(txtCategoryID.Text)) Then
+            MessageBox.Show("Supplier ID and Category ID must be numbers.", "ProductAddItem")
+            Return
+        End If
         Produto.ProductsAddItem(txtProductName.Text, txtSupplierID.Text, txtCategoryID.Text)
 
     End Sub

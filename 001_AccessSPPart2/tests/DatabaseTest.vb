@@ -30,6 +30,25 @@ Public MustInherit Class DatabaseTest
         End Using
     End Function
 
+    ''' <summary>Runs a click, closes each dialog it shows as a user would, and returns their titles, a title a line.</summary>
+    Protected Shared Function Dialogs(ByVal click As Action) As String
+        Dim titles As String = ""
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog As Form In Application.OpenForms
+                                           If dialog.Modal AndAlso dialog.Visible Then
+                                               titles &= dialog.Text & vbLf
+                                               dialog.Close()
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            click()
+        End Using
+        Return titles
+    End Function
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Directory.SetCurrentDirectory(previousDirectory)
         Directory.Delete(folder, True)

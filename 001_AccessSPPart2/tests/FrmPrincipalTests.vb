@@ -17,7 +17,7 @@ Public Class FrmPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub AddSavesTheProductAndAnEmptySupplierThrowsBeforeSaving()
+    Public Sub AddSavesTheProductAndRefusesAnEmptySupplier()
         Using principal As New frmPrincipal
             principal.Show()
             principal.btnProductsAddItem.PerformClick()
@@ -25,7 +25,7 @@ Public Class FrmPrincipalTests
 
             incluir.txtProductName.Text = "Guaraná"
             incluir.txtCategoryID.Text = "1"
-            Assert.Throws(Of InvalidCastException)(Sub() incluir.btnAddNew.PerformClick())
+            Assert.Equal("ProductAddItem" & vbLf, Dialogs(Sub() incluir.btnAddNew.PerformClick()))
             Assert.Equal("", Sql("SELECT * FROM Products;"))
 
             incluir.txtSupplierID.Text = "10"
@@ -43,8 +43,13 @@ Public Class FrmPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub DeleteItemRemovesOnlyThatProduct()
+    Public Sub DeleteItemRemovesOnlyThatProductAndACancelledIDDeletesNothing()
         Sql("INSERT INTO Products (ProductID, ProductName) VALUES (7, 'Chai'), (8, 'Chang');")
+        Using principal As New frmPrincipal
+            principal.Show()
+            ' The input box is closed with no ID, then the message box that refuses it.
+            Assert.Equal("Delete Item" & vbLf & "Delete Item" & vbLf, Dialogs(Sub() principal.btnProductsDeleteItem.PerformClick()))
+        End Using
         Dim Produto As New AcessoBD
         Produto.ProductsDeleteItem(7)
         Assert.Equal("8|Chang" & vbLf, Sql("SELECT ProductID, ProductName FROM Products;"))

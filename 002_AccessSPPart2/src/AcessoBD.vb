@@ -180,8 +180,11 @@ Public Class AcessoBD
 
       ' The connection is held open only for the single ExecuteNonQuery call.
       connection.Open()
-      command.ExecuteNonQuery()
-      connection.Close()
+      Try
+         command.ExecuteNonQuery()
+      Finally
+         connection.Close()
+      End Try
    End Sub
 
 
@@ -231,8 +234,11 @@ Public Class AcessoBD
       command.CommandText = "EXECUTE spAtualizaProdutos"
 
       connection.Open()
-      command.ExecuteNonQuery()
-      connection.Close()
+      Try
+         command.ExecuteNonQuery()
+      Finally
+         connection.Close()
+      End Try
    End Sub
 
    ''' <summary>
@@ -264,8 +270,11 @@ Public Class AcessoBD
       command.CommandText = "EXECUTE spDeletaProduto"
 
       connection.Open()
-      command.ExecuteNonQuery()
-      connection.Close()
+      Try
+         command.ExecuteNonQuery()
+      Finally
+         connection.Close()
+      End Try
 
    End Sub
 

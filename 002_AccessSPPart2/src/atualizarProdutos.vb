@@ -19,7 +19,10 @@ Public Class atualizarProdutos
 
       Dim prodAtualizar As New AcessoBD()
 
-      ' CInt throws when the code box is empty or not a number, so the update is never reached.
+      If Not IsNumeric(txtProductID.Text) Then
+         MessageBox.Show("Informe o código do produto em números.", "Atualizar Produtos")
+         Return
+      End If
       prodAtualizar.atualizarProdutos(CInt(txtProductID.Text), txtProductName.Text)
    End Sub
 

@@ -19,7 +19,10 @@ Public Class excluirProdutos
 
       Dim prodDeletar As New AcessoBD()
 
-      ' CInt throws when the code box is empty or not a number, so nothing is deleted.
+      If Not IsNumeric(txtProductID.Text) Then
+         MessageBox.Show("Informe o código do produto em números.", "Excluir Produto")
+         Return
+      End If
       prodDeletar.deletarProdutos(CInt(txtProductID.Text))
    End Sub
 

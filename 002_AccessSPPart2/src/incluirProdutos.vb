@@ -13,8 +13,12 @@ Partial Public Class incluirProdutos
 		Dim incluirProduto As AcessoBD
 		incluirProduto = New AcessoBD
 
-		' CInt and CDbl throw on empty or non-numeric text before anything is saved; the
-		' quantity is passed as raw text.
+		' Only the quantity is passed as raw text; every other field but the name must be a number.
+		If Not (IsNumeric(txtcodFornecedor.Text) AndAlso IsNumeric(txtcodCategoria.Text) AndAlso IsNumeric(txtPreco.Text) _
+			AndAlso IsNumeric(txtEstoque.Text) AndAlso IsNumeric(txtPedido.Text) AndAlso IsNumeric(txtMinimo.Text)) Then
+			MessageBox.Show("Preencha fornecedor, categoria, preço, estoque, pedido e mínimo com números.", "Incluir Produtos Novos")
+			Return
+		End If
 		incluirProduto.incluirProdutos(txtNomeProduto.Text, CInt(txtcodFornecedor.Text), CInt(txtcodCategoria.Text), txtQuantidade.Text, CDbl(txtPreco.Text), CInt(txtEstoque.Text), CInt(txtPedido.Text), CInt(txtMinimo.Text))
 	End Sub
 

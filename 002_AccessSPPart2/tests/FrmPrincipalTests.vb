@@ -24,7 +24,7 @@ Public Class FrmPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub IncluirSavesEveryFieldAndAnEmptySupplierThrowsBeforeSaving()
+    Public Sub IncluirSavesEveryFieldAndRefusesAnEmptySupplier()
         Dim incluir As incluirProdutos = Open(Of incluirProdutos)(principal.MenuItem3)
         incluir.txtNomeProduto.Text = "Guaraná"
         incluir.txtcodCategoria.Text = "1"
@@ -33,7 +33,7 @@ Public Class FrmPrincipalTests
         incluir.txtEstoque.Text = "20"
         incluir.txtPedido.Text = "5"
         incluir.txtMinimo.Text = "3"
-        Assert.Throws(Of InvalidCastException)(Sub() incluir.btnAddNew.PerformClick())
+        Assert.Equal("Incluir Produtos Novos" & vbLf, Dialogs(Sub() incluir.btnAddNew.PerformClick()))
         Assert.Equal("", Sql("SELECT * FROM Products;"))
 
         incluir.txtcodFornecedor.Text = "10"
@@ -42,9 +42,10 @@ Public Class FrmPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub AtualizarRenamesOnlyThatProduct()
+    Public Sub AtualizarRenamesOnlyThatProductAndRefusesAnEmptyCode()
         Sql("INSERT INTO Products (ProductID, ProductName) VALUES (7, 'Chai'), (8, 'Chang');")
         Dim atualizar As atualizarProdutos = Open(Of atualizarProdutos)(principal.MenuItem4)
+        Assert.Equal("Atualizar Produtos" & vbLf, Dialogs(Sub() atualizar.btnUpdate.PerformClick()))
         atualizar.txtProductID.Text = "8"
         atualizar.txtProductName.Text = "Ikura"
         atualizar.btnUpdate.PerformClick()
@@ -52,9 +53,11 @@ Public Class FrmPrincipalTests
     End Sub
 
     <Fact>
-    Public Sub ExcluirRemovesOnlyThatProduct()
+    Public Sub ExcluirRemovesOnlyThatProductAndRefusesAnEmptyCode()
         Sql("INSERT INTO Products (ProductID, ProductName) VALUES (7, 'Chai'), (8, 'Chang');")
         Dim excluir As excluirProdutos = Open(Of excluirProdutos)(principal.MenuItem5)
+        Assert.Equal("Excluir Produto" & vbLf, Dialogs(Sub() excluir.btnDelete.PerformClick()))
+        Assert.Equal("2" & vbLf, Sql("SELECT COUNT(*) FROM Products;"))
         excluir.txtProductID.Text = "7"
         excluir.btnDelete.PerformClick()
         Assert.Equal("8|Chang" & vbLf, Sql("SELECT ProductID, ProductName FROM Products;"))
