@@ -69,7 +69,7 @@ Public Class AcessoBD
       Dim parameterUnitsInStock As New OleDbParameter()
 
       ' Associa o UnitsOnOrder de entrada ao parâmetro UnitsOnOrder
-      Dim parameterUnitsOnStock As New OleDbParameter()
+      Dim parameterUnitsOnOrder As New OleDbParameter()
 
       ' Associa o ReorderLevel de entrada ao parâmetro ReorderLevel
       Dim parameterReorderLevel As New OleDbParameter()
@@ -154,7 +154,7 @@ Public Class AcessoBD
       command.Parameters.Add(parameterUnitsInStock)
 
       ' Configura o nome e o tipo do parâmetro
-      With parameterUnitsOnStock
+      With parameterUnitsOnOrder
          .ParameterName = "uniPedido"
          .OleDbType = OleDbType.Integer
          .Size = 4
@@ -162,7 +162,7 @@ Public Class AcessoBD
       End With
 
       ' Add the parameter to the Parameters collection.     
-      command.Parameters.Add(parameterUnitsOnStock)
+      command.Parameters.Add(parameterUnitsOnOrder)
 
       ' Configura o nome e o tipo do parâmetro
       With parameterReorderLevel
