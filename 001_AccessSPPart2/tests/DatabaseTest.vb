@@ -30,15 +30,26 @@ Public MustInherit Class DatabaseTest
         End Using
     End Function
 
-    ''' <summary>Runs a click, closes each dialog it shows as a user would, and returns their titles, a title a line.</summary>
-    Protected Shared Function Dialogs(ByVal click As Action) As String
+    ''' <summary>
+    ''' Runs a click and returns the titles of the dialogs it shows, a title a line. As a user would,
+    ''' it types each answer in turn into a dialog's text box and presses OK, and closes the
+    ''' dialogs that come after the answers run out.
+    ''' </summary>
+    Protected Shared Function Dialogs(ByVal click As Action, ByVal ParamArray answers As String()) As String
         Dim titles As String = ""
+        Dim answered As Integer = 0
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        For Each dialog As Form In Application.OpenForms
                                            If dialog.Modal AndAlso dialog.Visible Then
                                                titles &= dialog.Text & vbLf
-                                               dialog.Close()
+                                               If answered < answers.Length Then
+                                                   dialog.Controls.OfType(Of TextBox)().First().Text = answers(answered)
+                                                   answered += 1
+                                                   dialog.AcceptButton.PerformClick()
+                                               Else
+                                                   dialog.Close()
+                                               End If
                                                Exit For
                                            End If
                                        Next

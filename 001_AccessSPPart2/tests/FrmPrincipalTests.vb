@@ -37,8 +37,10 @@ Public Class FrmPrincipalTests
     <Fact>
     Public Sub UpdateItemRenamesOnlyThatProduct()
         Sql("INSERT INTO Products (ProductID, ProductName) VALUES (7, 'Chai'), (8, 'Chang');")
-        Dim Produto As New AcessoBD
-        Produto.ProductsUpdateItem(8, "Ikura")
+        Using principal As New frmPrincipal
+            principal.Show()
+            Assert.Equal("Update Item" & vbLf & "Update Item" & vbLf, Dialogs(Sub() principal.btnProductsUpdateItem.PerformClick(), "8", "Ikura"))
+        End Using
         Assert.Equal("7|Chai" & vbLf & "8|Ikura" & vbLf, Sql("SELECT ProductID, ProductName FROM Products ORDER BY ProductID;"))
     End Sub
 
@@ -49,9 +51,8 @@ Public Class FrmPrincipalTests
             principal.Show()
             ' The input box is closed with no ID, then the message box that refuses it.
             Assert.Equal("Delete Item" & vbLf & "Delete Item" & vbLf, Dialogs(Sub() principal.btnProductsDeleteItem.PerformClick()))
+            Assert.Equal("Delete Item" & vbLf, Dialogs(Sub() principal.btnProductsDeleteItem.PerformClick(), "7"))
         End Using
-        Dim Produto As New AcessoBD
-        Produto.ProductsDeleteItem(7)
         Assert.Equal("8|Chang" & vbLf, Sql("SELECT ProductID, ProductName FROM Products;"))
     End Sub
 
